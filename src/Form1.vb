@@ -1,0 +1,121 @@
+Public Class Form1
+    Dim ofd6 As New OpenFileDialog
+
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+
+        selectfile.HandleDroppedFile(TextBox1.Text)
+
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        ' Clicking again while an install is still running raises an exception, since the worker
+        ' is busy.
+        bgworker1.RunWorkerAsync()
+
+    End Sub
+
+    Private Sub bgworker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgworker1.DoWork
+        ' Each step returns 1 on success; copying starts only after extraction succeeds, and the
+        ' message shows only when both do.
+        If extract.ExtractModFile(TextBox1.Text) = 1 Then
+            If FileCopier.InstallFiles() = 1 Then
+
+                MsgBox("success", vbInformation)
+            End If
+        End If
+
+    End Sub
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            extract.directry_crap()
+            ' Paths are relative to the current directory; an existing folder is not an error.
+            My.Computer.FileSystem.CreateDirectory("tmp")
+            My.Computer.FileSystem.CreateDirectory("tmp\arch")
+
+        Catch ex As Exception
+            MsgBox(ex)
+
+        End Try
+        TextBox2.Text = My.Settings.gamefolder
+
+        My.Settings.gamefolder = TextBox2.Text
+
+        My.Settings.Save()
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Dim fb As New FolderBrowserDialog
+        If fb.ShowDialog = Windows.Forms.DialogResult.OK Then
+
+            Try
+                If IO.Directory.Exists(fb.SelectedPath) Then
+
+                    TextBox2.Text = fb.SelectedPath
+
+                    ' Saved at once, so the next install and later sessions use this folder.
+                    My.Settings.gamefolder = TextBox2.Text
+
+                    My.Settings.Save()
+                    If IO.File.Exists(My.Settings.gamefolder + "\vorbis.dll") Then
+
+                    End If
+                End If
+
+
+            Catch ex As Exception
+                MsgBox(ex.ToString)
+
+            End Try
+        End If
+
+    End Sub
+
+    Private Sub Form1_DragDrop(sender As Object, e As DragEventArgs) Handles MyBase.DragDrop
+        ' The dropped data is not read; a drop only opens the browse dialog.
+        selectfile.HandleDroppedFile(TextBox1.Text)
+    End Sub
+
+    Private Sub Form1_DragEnter(sender As Object, e As DragEventArgs) Handles MyBase.DragEnter
+
+
+    End Sub
+
+    Private Sub TextBox1_DragEnter(sender As Object, e As DragEventArgs) Handles TextBox1.DragEnter
+        TextBox1.BackColor = Color.Blue
+
+    End Sub
+
+    Private Sub TextBox1_DragOver(sender As Object, e As DragEventArgs) Handles TextBox1.DragOver
+
+
+    End Sub
+
+    Private Sub TextBox1_DragDrop(sender As Object, e As DragEventArgs) Handles TextBox1.DragDrop
+        selectfile.HandleDroppedFile(TextBox1.Text)
+
+    End Sub
+
+    Private Sub Button1_MouseHover(sender As Object, e As EventArgs) Handles Button1.MouseHover
+
+
+    End Sub
+
+    Private Sub Label3_MouseHover(sender As Object, e As EventArgs) Handles Label3.MouseHover
+
+    End Sub
+
+    Private Sub Label3_Click(sender As Object, e As EventArgs) Handles Label3.Click
+        about.ShowDialog()
+
+    End Sub
+
+    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
+        ' Contains is case-sensitive, and the title is not restored when the text changes again.
+        If TextBox1.Text.Contains("skin") Then
+            Me.Text = "Bored with the looks?"
+        End If
+
+    End Sub
+End Class
