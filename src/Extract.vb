@@ -68,7 +68,7 @@ Module extract
 
             If Not Directory.Exists("tmp\arch") Then
                 ' The loop above also deletes tmp\arch, so it is recreated here.
-                System.IO.Directory.CreateDirectory("tmp\arch")
+                My.Computer.FileSystem.CreateDirectory("tmp\arch")
             End If
 
             Return 1
@@ -85,7 +85,7 @@ Module extract
     Public Function ExtractWith7Zip(ByVal arch As String)
         Try
             ' Get the extraction directory and the executable file path for 7-Zip.
-            Dim ext As String = My.Computer.FileSystem.CurrentDirectory.ToString + "\tmp\"
+            Dim ext As String = IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "tmp")
             Dim FilePath = "7z.exe"
 
             ' Create a new process and start it.

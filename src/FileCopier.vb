@@ -1,6 +1,6 @@
 Module FileCopier
     ''' <summary>
-    ''' These lists live for the whole session and are only ever added to.
+    ''' These lists live for the whole session; FindModFiles empties filestocopy before each search.
     ''' </summary>
     Dim filestocopy As New List(Of String)
     Dim dirstocopy As New List(Of String)
@@ -23,6 +23,7 @@ Module FileCopier
     End Function
     Public Function FindModFiles()
         Try
+            filestocopy.Clear()
             ' Searches the process's current directory and all subfolders; whatever lies there
             ' gets installed.
             Dim filespath = My.Computer.FileSystem.CurrentDirectory.ToString() 'current modded dir to copy to game folder

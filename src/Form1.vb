@@ -29,10 +29,10 @@ Public Class Form1
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            extract.directry_crap()
             ' Paths are relative to the current directory; an existing folder is not an error.
             My.Computer.FileSystem.CreateDirectory("tmp")
             My.Computer.FileSystem.CreateDirectory("tmp\arch")
+            extract.directry_crap()
 
         Catch ex As Exception
             MsgBox(ex)
@@ -78,12 +78,13 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_DragEnter(sender As Object, e As DragEventArgs) Handles MyBase.DragEnter
-
+        e.Effect = DragDropEffects.Copy
 
     End Sub
 
     Private Sub TextBox1_DragEnter(sender As Object, e As DragEventArgs) Handles TextBox1.DragEnter
         TextBox1.BackColor = Color.Blue
+        e.Effect = DragDropEffects.Copy
 
     End Sub
 

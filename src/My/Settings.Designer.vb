@@ -44,13 +44,26 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")> _
         Public Property gamefolder() As String
             Get
                 Return CType(Me("gamefolder"), String)
             End Get
             Set(ByVal value As String)
                 Me("gamefolder") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")> _
+        Public Property modid() As Integer
+            Get
+                Return CType(Me("modid"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("modid") = value
             End Set
         End Property
     End Class
