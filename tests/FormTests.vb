@@ -1,3 +1,4 @@
+<Collection("CurrentFolder")>
 Public Class FormTests
     Inherits TestFolders
 

@@ -1,3 +1,4 @@
+<Collection("CurrentFolder")>
 Public Class InstallTests
     Inherits TestFolders
 

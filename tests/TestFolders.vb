@@ -3,7 +3,6 @@
 ''' the files to install), a game folder saved as My.Settings.gamefolder, and a folder for mods
 ''' outside the current one. The saved settings and the current folder are put back afterwards.
 ''' </summary>
-<Collection("CurrentFolder")>
 Public MustInherit Class TestFolders
     Implements IDisposable
 
