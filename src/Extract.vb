@@ -102,12 +102,14 @@ Module extract
             Info.WorkingDirectory = ext
 
             ' Start the process with these options.
-            Dim Proc As New Process()
-            Proc.StartInfo = Info
-            Proc.Start()
-            Proc.WaitForExit()
+            Using Proc As New Process()
+                Proc.StartInfo = Info
+                Proc.Start()
+                Proc.WaitForExit()
 
-            ' 1 means 7-Zip started and exited; its exit code is not read.
+                ' 1 means 7-Zip exited with code 0, without an error.
+                If Proc.ExitCode <> 0 Then Return 0
+            End Using
             Return 1
         Catch ex As Exception
             MsgBox(ex.ToString)

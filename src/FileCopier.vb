@@ -24,9 +24,9 @@ Module FileCopier
     Public Function FindModFiles()
         Try
             filestocopy.Clear()
-            ' Searches the process's current directory and all subfolders; whatever lies there
-            ' gets installed.
-            Dim filespath = My.Computer.FileSystem.CurrentDirectory.ToString() 'current modded dir to copy to game folder
+            ' Searches the extraction folder, tmp\ under the process's current directory, and all
+            ' its subfolders; whatever lies there gets installed.
+            Dim filespath = IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "tmp") 'modded dir to copy to game folder
 
             For Each file As String In My.Computer.FileSystem.GetFiles(filespath, FileIO.SearchOption.SearchAllSubDirectories, "*.cs") 'CS file manipulate
                 filestocopy.Add(file)

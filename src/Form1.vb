@@ -9,16 +9,15 @@ Public Class Form1
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        ' Clicking again while an install is still running raises an exception, since the worker
-        ' is busy.
-        bgworker1.RunWorkerAsync()
+        ' A click while an install is still running is ignored; the worker gets the mod path here.
+        If Not bgworker1.IsBusy Then bgworker1.RunWorkerAsync(TextBox1.Text)
 
     End Sub
 
     Private Sub bgworker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgworker1.DoWork
         ' Each step returns 1 on success; copying starts only after extraction succeeds, and the
         ' message shows only when both do.
-        If extract.ExtractModFile(TextBox1.Text) = 1 Then
+        If extract.ExtractModFile(e.Argument) = 1 Then
             If FileCopier.InstallFiles() = 1 Then
 
                 MsgBox("success", vbInformation)
@@ -35,7 +34,7 @@ Public Class Form1
             extract.directry_crap()
 
         Catch ex As Exception
-            MsgBox(ex)
+            MsgBox(ex.ToString)
 
         End Try
         TextBox2.Text = My.Settings.gamefolder

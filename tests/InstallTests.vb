@@ -37,6 +37,7 @@ Public Class InstallTests
     <Fact>
     Public Sub InstallCopiesScriptFilesTwiceInOneSession()
         Dim before = Settings.modid
+        IO.File.WriteAllText(Path.Combine(Work, "app.ini"), "not part of the mod")
         Install(MakeMod("car", "car.ini", "sub/car.cs", "text.fxt", "readme.txt"))
         Assert.Equal({"car.cs", "car.ini", "text.fxt"}, GameFiles())
         Assert.Equal(before + 1, Settings.modid)
@@ -47,9 +48,9 @@ Public Class InstallTests
     End Sub
 
     <Fact>
-    Public Sub MissingArchiveCopiesNothingAndKeepsModid()
+    Public Sub MissingArchiveFailsAndKeepsModid()
         Dim before = Settings.modid
-        Global.CSI.extract.ExtractModFile(Path.Combine(Mods, "none.zip"))
+        Assert.Equal(0, CInt(Global.CSI.extract.ExtractModFile(Path.Combine(Mods, "none.zip"))))
         Assert.Empty(Directory.GetFiles(Path.Combine(Work, "tmp", "arch")))
         Assert.Equal(before, Settings.modid)
     End Sub
