@@ -4,7 +4,7 @@ Public Class Form1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
-        selectfile.HandleDroppedFile(TextBox1.Text)
+        selectfile.BrowseModFile(TextBox1.Text)
 
     End Sub
 
@@ -73,7 +73,7 @@ Public Class Form1
 
     Private Sub Form1_DragDrop(sender As Object, e As DragEventArgs) Handles MyBase.DragDrop
         ' The dropped data is not read; a drop only opens the browse dialog.
-        selectfile.HandleDroppedFile(TextBox1.Text)
+        selectfile.BrowseModFile(TextBox1.Text)
     End Sub
 
     Private Sub Form1_DragEnter(sender As Object, e As DragEventArgs) Handles MyBase.DragEnter
@@ -93,7 +93,7 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox1_DragDrop(sender As Object, e As DragEventArgs) Handles TextBox1.DragDrop
-        selectfile.HandleDroppedFile(TextBox1.Text)
+        selectfile.BrowseModFile(TextBox1.Text)
 
     End Sub
 

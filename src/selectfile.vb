@@ -1,6 +1,6 @@
 Module selectfile
 
-    Public Function HandleDroppedFile(ByVal filepath As String) 'browse function
+    Public Function BrowseModFile(ByVal filepath As String) 'browse function
         ' The stored value "0" means no game folder has been chosen yet.
         If My.Settings.gamefolder = "0" Then
             MsgBox("game folder not set")
