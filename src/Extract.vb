@@ -10,11 +10,7 @@ Module extract
             ' decides whether the copy runs.
             directry_crap()
 
-            Dim cdir As String = My.Computer.FileSystem.CurrentDirectory.ToString + "\tmp\arch\" ' Store Archive Directory
-
-            Dim OpenFileDialog1 As New OpenFileDialog() With {
-                .FileName = filename
-             }
+            Dim cdir As String = My.Computer.FileSystem.CurrentDirectory + "\tmp\arch\" ' Store Archive Directory
 
             ' # Set New modid for manual imported archive file
             ' # To prevent other archives from being overwritten

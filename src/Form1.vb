@@ -1,6 +1,4 @@
 Public Class Form1
-    Dim ofd6 As New OpenFileDialog
-
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
