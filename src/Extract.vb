@@ -88,7 +88,7 @@ Module extract
             ' The 7-Zip command line program is 7za.exe or 7z.exe.
             ' Specify the directory of the mod
 
-            Dim Args As String = "e " & Chr(34) & arch & Chr(34) & " -o" & Chr(34) & ext & Chr(34) + " -y"
+            Dim Args As String = "e " & ControlChars.Quote & arch & ControlChars.Quote & " -o" & ControlChars.Quote & ext & ControlChars.Quote + " -y"
             ' Set the options.
             Dim Info As New ProcessStartInfo()
             Info.UseShellExecute = False
